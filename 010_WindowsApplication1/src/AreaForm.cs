@@ -1,0 +1,67 @@
+using System;
+using System.Collections.Generic;
+using System.Diagnostics;
+using System.Runtime.CompilerServices;
+using System.Windows.Forms;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace WindowsApplication1
+{
+    [DesignerGenerated()]
+    public partial class AreaForm : System.Windows.Forms.Form
+    {
+        private static List<WeakReference> __ENCList = new List<WeakReference>();
+        [DebuggerNonUserCode()]
+        public AreaForm()
+        {
+            __ENCAddToList(this);
+            InitializeComponent();
+        }
+
+        [DebuggerNonUserCode()]
+        private static void __ENCAddToList(object value)
+        {
+            List<WeakReference> list = __ENCList;
+            lock (list)
+            {
+                if (__ENCList.Count == __ENCList.Capacity)
+                {
+                    int newIndex = 0;
+                    int i = 0;
+                    int loopTo = __ENCList.Count - 1;
+                    for (i = 0; i <= loopTo; i++)
+                    {
+                        var weakReference = __ENCList[i];
+                        if (weakReference.IsAlive)
+                        {
+                            if (i != newIndex)
+                                __ENCList[newIndex] = __ENCList[i];
+                            newIndex += 1;
+                        }
+                    }
+
+                    __ENCList.RemoveRange(newIndex, __ENCList.Count - newIndex);
+                    __ENCList.Capacity = __ENCList.Count;
+                }
+
+                __ENCList.Add(new WeakReference(RuntimeHelpers.GetObjectValue(value)));
+            }
+        }
+
+        private void RadiusText_TextChanged(object sender, EventArgs e)
+        {
+            float area;
+            float radius;
+            radius = (float)Conversion.Val(RadiusText.Text);
+            area = (float)(3.1415 * Math.Pow(radius, 2));
+            DisplayLabel.Text = Strings.Format(area, "0.0");
+        }
+
+        [MethodImpl(MethodImplOptions.NoInlining | MethodImplOptions.NoOptimization)]
+        private void Button1_Click(object sender, EventArgs e)
+        {
+            ProjectData.EndApp();
+        }
+    }
+}

@@ -1,0 +1,11 @@
+namespace WindowsApplication1
+{
+    static class Program
+    {
+        [System.STAThread]
+        static void Main()
+        {
+            System.Windows.Forms.Application.Run(new AreaForm());
+        }
+    }
+}

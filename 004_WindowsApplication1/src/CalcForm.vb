@@ -56,23 +56,23 @@ Public Class CalcForm
     End Sub
 
     Private Sub PlusButton_Click(sender As Object, e As EventArgs) Handles PlusButton.Click
-        Operation = 1
         Calc(Operation)
+        Operation = 1
     End Sub
 
     Private Sub MinusButton_Click(sender As Object, e As EventArgs) Handles MinusButton.Click
-        Operation = 2
         Calc(Operation)
+        Operation = 2
     End Sub
 
     Private Sub TimesButton_Click(sender As Object, e As EventArgs) Handles TimesButton.Click
-        Operation = 3
         Calc(Operation)
+        Operation = 3
     End Sub
 
     Private Sub DivideButton_Click(sender As Object, e As EventArgs) Handles DivideButton.Click
-        Operation = 4
         Calc(Operation)
+        Operation = 4
     End Sub
 
     ''' <summary>
@@ -113,6 +113,7 @@ Public Class CalcForm
     Private Sub ClearButton_Click(sender As Object, e As EventArgs) Handles ClearButton.Click
         AnswerText.Text = ""
         Total = 0
+        First = True
     End Sub
 
     ''' <summary>

@@ -11,7 +11,7 @@ Public Class ShapeContainer
 
     Protected Overrides Sub OnParentChanged(e As EventArgs)
         MyBase.OnParentChanged(e)
-        AddHandler Parent.Paint, AddressOf DrawShapes
+        If Parent IsNot Nothing Then AddHandler Parent.Paint, AddressOf DrawShapes
     End Sub
 
     Private Sub DrawShapes(sender As Object, e As PaintEventArgs)

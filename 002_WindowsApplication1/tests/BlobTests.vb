@@ -9,18 +9,20 @@ Public Class BlobTests
     End Sub
 
     ''' <summary>
-    ''' Lets the form's timer run until it moves the picture, and gives the picture's new left edge.
+    ''' Lets the form's timer tick once, and gives the picture's new left edge.
     ''' </summary>
     Private Function NextTick() As Integer
-        Dim Before As Integer = Main.BlobImage.Left
+        Main.Timer1.Start()
         Do
             Application.DoEvents()
-        Loop While Main.BlobImage.Left = Before
+        Loop While Main.Timer1.Enabled
         Return Main.BlobImage.Left
     End Function
 
     <Fact>
     Public Sub TheTimerMovesThePictureRightAndWrapsItPastTheFormsWidth()
+        ' Each tick stops the timer, so that no second tick comes before the picture is read.
+        AddHandler Main.Timer1.Tick, Sub() Main.Timer1.Stop()
         Dim Before As Integer = Main.BlobImage.Left
         Assert.Equal(Before + 10, NextTick())
         Main.BlobImage.Left = Main.Width + 1

@@ -1,7 +1,13 @@
 Imports Xunit
 
 Public Class CalcTests
-    Private Shared Function Press(Main As CalcForm, ParamArray Keys As Button()) As String
+    Private ReadOnly Main As New CalcForm
+
+    Public Sub New()
+        Main.Show()
+    End Sub
+
+    Private Function Press(ParamArray Keys As Button()) As String
         For Each Key As Button In Keys
             Key.PerformClick()
         Next
@@ -10,19 +16,15 @@ Public Class CalcTests
 
     <Fact>
     Public Sub ChainedSumAppliesEachOperatorToTheNumberAfterIt()
-        Dim Main As New CalcForm
-        Main.Show()
         With Main
-            Assert.Equal("7", Press(Main, .FourButton, .PlusButton, .FiveButton, .MinusButton, .TwoButton, .EqualsButton))
+            Assert.Equal("7", Press(.FourButton, .PlusButton, .FiveButton, .MinusButton, .TwoButton, .EqualsButton))
         End With
     End Sub
 
     <Fact>
     Public Sub ClearStartsTheSumAfresh()
-        Dim Main As New CalcForm
-        Main.Show()
         With Main
-            Assert.Equal("6", Press(Main, .SixButton, .TimesButton, .ClearButton, .TwoButton, .TimesButton, .ThreeButton, .EqualsButton))
+            Assert.Equal("6", Press(.SixButton, .TimesButton, .ClearButton, .TwoButton, .TimesButton, .ThreeButton, .EqualsButton))
         End With
     End Sub
 End Class

@@ -28,17 +28,18 @@ Public Class WordTests
     Public Sub FontItemsSetTheFamilyAndStyleItemsTheStyle()
         Dim Main As New Form1
         Main.Show()
+        Dim Arial As FontFamily = New Font("Arial", 12).FontFamily
         Main.ArialToolStripMenuItem.PerformClick()
-        Assert.Equal(New Font("Arial", 12).FontFamily, Main.WPText.Font.FontFamily)
+        Assert.Equal(Arial, Main.WPText.Font.FontFamily)
         Main.BoldToolStripMenuItem.PerformClick()
         Assert.Equal(FontStyle.Bold, Main.WPText.Font.Style)
         Main.ItalicToolStripMenuItem.PerformClick()
         Assert.Equal(FontStyle.Italic, Main.WPText.Font.Style)
         Main.PlainToolStripMenuItem.PerformClick()
         Assert.Equal(FontStyle.Regular, Main.WPText.Font.Style)
-        Assert.Equal(New Font("Arial", 12).FontFamily, Main.WPText.Font.FontFamily)
+        Assert.Equal(Arial, Main.WPText.Font.FontFamily)
         Main.TimesToolStripMenuItem.PerformClick()
         Assert.Equal(New Font("Times New Roman", 12).FontFamily, Main.WPText.Font.FontFamily)
-        Assert.NotEqual(New Font("Arial", 12).FontFamily, Main.WPText.Font.FontFamily)
+        Assert.NotEqual(Arial, Main.WPText.Font.FontFamily)
     End Sub
 End Class

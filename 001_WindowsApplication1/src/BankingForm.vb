@@ -27,9 +27,12 @@ Public Class BankingForm
 
     Private Sub WithdrawalButton_Click(sender As System.Object, e As System.EventArgs) Handles WithdrawalButton.Click
         Dim Amt As Single = -1
+        Dim Answer As String
 
         While Amt < 0 Or Amt > 500
-            Amt = InputBox("Enter amount to withdraw", "Withdrawal", "$0.00")
+            Answer = InputBox("Enter amount to withdraw", "Withdrawal", "$0.00")
+            ' Cancel or text that is not a number gives 0, as in Deposit.
+            Amt = If(IsNumeric(Answer), CSng(Answer), 0)
             ' An amount over the balance but within 0 to 500 ends the loop without withdrawing,
             ' e.g. balance 100, amount 200.
             If Amt > Bal Then

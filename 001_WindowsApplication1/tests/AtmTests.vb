@@ -68,11 +68,14 @@ Public Class AtmTests
     End Sub
 
     <Fact>
-    Public Sub AWithdrawalOverTheBalanceIsRefusedAndNothingTaken()
+    Public Sub AWithdrawalOverTheBalanceOrNotANumberTakesNothing()
         SignIn("Brown", "3456")
         Using Answer As New Prompts("200")
             My.Forms.BankingForm.WithdrawalButton.PerformClick()
             Assert.Equal({"Amount greater than balance of account"}, Answer.Messages)
+        End Using
+        Using New Prompts("abc")
+            My.Forms.BankingForm.WithdrawalButton.PerformClick()
         End Using
         Assert.Equal("Current account balance is $100.00", Balance())
     End Sub

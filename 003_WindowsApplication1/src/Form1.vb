@@ -8,8 +8,8 @@ Public Class Form1
     End Sub
     Private Sub InputButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputButton.Click
         For i As Integer = 1 To 10
-            ' Blank or non-numeric input throws on conversion to Integer.
-            Number(i) = InputBox("Enter number " & i, "Data Entry")
+            ' Val gives 0 for Cancel, blank or non-numeric input.
+            Number(i) = Val(InputBox("Enter number " & i, "Data Entry"))
         Next
         InputButton.Visible = False
         SortButton.Visible = True

@@ -11,4 +11,15 @@ Public Class SortTests
         Main.SortButton.PerformClick()
         Assert.Equal("99 41 12 8 7 7 5 2 0 -3 ", Main.DisplayText.Text)
     End Sub
+
+    <Fact>
+    Public Sub ABlankEntryCountsAsZero()
+        Dim Main As New Form1
+        Main.Show()
+        Using New Prompts("4", "", "-1", "1", "1", "1", "1", "1", "1", "1")
+            Main.InputButton.PerformClick()
+        End Using
+        Main.SortButton.PerformClick()
+        Assert.Equal("4 1 1 1 1 1 1 1 0 -1 ", Main.DisplayText.Text)
+    End Sub
 End Class

@@ -26,9 +26,8 @@ Public Class DataForm
         For Num As Integer = 1 To 4
             Data(Num).FirstName = InputBox("Enter first name", "Student " & Num)
             Data(Num).Surname = InputBox("Enter surname", "Student " & Num)
-            ' The InputBox text is converted to Integer here, so empty or non-numeric input
-            ' throws.
-            Data(Num).IdNumb = InputBox("Enter ID number", "Student " & Num)
+            ' Val gives 0 for Cancel, blank or non-numeric input, here and for the scores.
+            Data(Num).IdNumb = Val(InputBox("Enter ID number", "Student " & Num))
 
         Next Num
         ScoreButton.Visible = True
@@ -44,9 +43,9 @@ Public Class DataForm
         ScoreButton.Visible = False
         For Num As Integer = 1 To 4
             Name = Data(Num).FirstName & " " & Data(Num).Surname
-            Score(Num).Maths = InputBox("Enter Maths score for " & Name)
-            Score(Num).English = InputBox("Enter English score for " & Name)
-            Score(Num).Science = InputBox("Enter Science score for " & Name)
+            Score(Num).Maths = Val(InputBox("Enter Maths score for " & Name))
+            Score(Num).English = Val(InputBox("Enter English score for " & Name))
+            Score(Num).Science = Val(InputBox("Enter Science score for " & Name))
         Next Num
         CalcButton.Visible = True
 
@@ -81,6 +80,8 @@ Public Class DataForm
     Private Sub SaveButton_Click(sender As System.Object, e As System.EventArgs) Handles SaveButton.Click
         'open a file
         Dim FileName As String = "C:\VB\Project 19\student.dat"
+        ' Makes the folder if it is missing; "/" serves Windows and Mono alike.
+        IO.Directory.CreateDirectory("C:/VB/Project 19")
         ' Opening the file this way replaces any earlier contents.
         Dim Writer As System.IO.StreamWriter = New System.IO.StreamWriter(FileName)
         For Num As Integer = 1 To 4

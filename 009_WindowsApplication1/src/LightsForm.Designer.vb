@@ -58,7 +58,7 @@ Partial Class LightsForm
         'GreenOval
         '
         Me.GreenOval.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.GreenOval.BackStyle = Microsoft.VisualBasic.PowerPacks.BackStyle.Opaque
+        Me.GreenOval.BackStyle = Microsoft.VisualBasic.PowerPacks.BackStyle.Transparent
         Me.GreenOval.Location = New System.Drawing.Point(27, 243)
         Me.GreenOval.Name = "GreenOval"
         Me.GreenOval.Size = New System.Drawing.Size(59, 58)
@@ -66,7 +66,7 @@ Partial Class LightsForm
         'AmberOval
         '
         Me.AmberOval.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.AmberOval.BackStyle = Microsoft.VisualBasic.PowerPacks.BackStyle.Opaque
+        Me.AmberOval.BackStyle = Microsoft.VisualBasic.PowerPacks.BackStyle.Transparent
         Me.AmberOval.Location = New System.Drawing.Point(27, 162)
         Me.AmberOval.Name = "AmberOval"
         Me.AmberOval.Size = New System.Drawing.Size(59, 58)

@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On
 
 ''' <summary>
-''' The designer makes all three ovals opaque, so every lamp shows lit until a button is pressed.
+''' The designer makes only the red oval opaque, so the lights start at Stop.
 ''' </summary>
 Public Class LightsForm
 

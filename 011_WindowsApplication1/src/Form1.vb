@@ -11,10 +11,9 @@ Public Class Form1
     End Sub
 
     Private Sub CutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CutToolStripMenuItem.Click
-        ' Clearing runs before the selection check, so Cut or Copy with nothing selected leaves
-        ' the clipboard empty.
-        Clipboard.Clear()
+        ' With nothing selected, Cut and Copy leave the clipboard as it was.
         If WPText.SelectedText <> "" Then
+            Clipboard.Clear()
             Clipboard.SetText(WPText.SelectedText)
         End If
         WPText.SelectedText = ""
@@ -22,8 +21,8 @@ Public Class Form1
     End Sub
 
     Private Sub CopyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem.Click
-        Clipboard.Clear()
         If WPText.SelectedText <> "" Then
+            Clipboard.Clear()
             Clipboard.SetText(WPText.SelectedText)
         End If
 

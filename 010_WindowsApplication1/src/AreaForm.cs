@@ -1,7 +1,6 @@
 using System;
 using System.Collections.Generic;
 using System.Diagnostics;
-using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
@@ -22,18 +21,14 @@ namespace WindowsApplication1
         [DebuggerNonUserCode()]
         private static void __ENCAddToList(object value)
         {
-            List<WeakReference> list = __ENCList;
-            lock (list)
+            lock (__ENCList)
             {
                 if (__ENCList.Count == __ENCList.Capacity)
                 {
                     int newIndex = 0;
-                    int i = 0;
-                    int loopTo = __ENCList.Count - 1;
-                    for (i = 0; i <= loopTo; i++)
+                    for (int i = 0; i < __ENCList.Count; i++)
                     {
-                        var weakReference = __ENCList[i];
-                        if (weakReference.IsAlive)
+                        if (__ENCList[i].IsAlive)
                         {
                             if (i != newIndex)
                                 __ENCList[newIndex] = __ENCList[i];
@@ -45,7 +40,7 @@ namespace WindowsApplication1
                     __ENCList.Capacity = __ENCList.Count;
                 }
 
-                __ENCList.Add(new WeakReference(RuntimeHelpers.GetObjectValue(value)));
+                __ENCList.Add(new WeakReference(value));
             }
         }
 
@@ -58,7 +53,6 @@ namespace WindowsApplication1
             DisplayLabel.Text = Strings.Format(area, "0.0");
         }
 
-        [MethodImpl(MethodImplOptions.NoInlining | MethodImplOptions.NoOptimization)]
         private void Button1_Click(object sender, EventArgs e)
         {
             ProjectData.EndApp();

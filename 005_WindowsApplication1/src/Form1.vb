@@ -15,9 +15,9 @@ Public Class Form1
 
         total = 0
         For m = 1 To 12
-            store = InputBox("Enter takings for month " & CStr(m), "Takings", "0")
+            store = InputBox("Enter takings for month " & m, "Takings", "0")
             ' Val takes only the leading number, so blank, cancelled or non-numeric input adds 0.
-            total = CSng(total + Val(store))
+            total = total + Val(store)
         Next m
 
         HeadingLabel.Visible = True

@@ -10,7 +10,7 @@ Public Class DataForm
 
         ' Write temp data to the writer.
         For intLop As Integer = 1 To 10
-            MyWriter.WriteLine("Test File " & CStr(intLop))
+            MyWriter.WriteLine("Test File " & intLop)
         Next
         ' Close MyWriter.
         MyWriter.Close()
